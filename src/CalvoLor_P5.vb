@@ -2,6 +2,7 @@ Public Class CalvoLor_P5
 
     Dim Count As Integer
     Dim strFileName As String
+    Dim appliance As New Appliance
     ''' <summary>
     ''' Nine entries, one per combo item, matched by position. Entry 0 belongs to the first item and
     ''' is 0.0, and btnKwH_Click starts listing at 1. A dropped file overwrites these values by
@@ -299,6 +300,21 @@ Public Class CalvoLor_P5
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
+    End Sub
+
+    Private Sub CalculateTotal()
+        'Electric cost, plus the water cost for the two water appliances
+        appliance.dblDailyTotal = appliance.dblAppCost * appliance.dblNumHrs * appliance.dblKilCost
+        Select Case appliance.strSelection
+            Case "Laundry Washer", "Cloth Washer"
+                appliance.dblDailyTotal += appliance.dblNumGals * appliance.dblNumHrs * appliance.dblWtrCost
+        End Select
+        appliance.dblMonthTotal = appliance.dblDailyTotal * 30
+        appliance.dblYearTotal = appliance.dblDailyTotal * 365
+
+        txtDailyTotal.Text = appliance.dblDailyTotal.ToString("c")
+        txtMonthlyTotal.Text = appliance.dblMonthTotal.ToString("c")
+        txtYearlyTotal.Text = appliance.dblYearTotal.ToString("c")
     End Sub
 
     Private Sub btnSaveResults_Click(sender As Object, e As EventArgs) Handles btnSaveResults.Click
