@@ -3,6 +3,8 @@ Public Class CalvoLor_P5
     Dim Count As Integer
     Dim strFileName As String
     Dim appliance As New Appliance
+    ' One name per combo item, matched by position with dblDfltPower; item 0 is a prompt.
+    Dim comboitems() As String = {"Select an Appliance", "Clothes Dryer", "Oscillating Fan", "Electric Oven", "Refrigerator", "Space Heater", "Flat Screen TV", "Laundry Washer", "Cloth Washer"}
     ''' <summary>
     ''' Nine entries, one per combo item, matched by position. Entry 0 belongs to the first item and
     ''' is 0.0, and btnKwH_Click starts listing at 1. A dropped file overwrites these values by
@@ -347,6 +349,10 @@ Public Class CalvoLor_P5
         LoadFile()
     End Sub
 
+
+    Private Sub ComboBoxItems()
+        cmbAppliance.Items.AddRange(comboitems)
+    End Sub
 
     Private Sub ObmeFen_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ComboBoxItems()

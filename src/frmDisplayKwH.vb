@@ -1,0 +1,3 @@
+Public Class frmDisplayKwH
+
+End Class
