@@ -2,6 +2,7 @@ Public Class CalvoLor_P5
 
     Dim Count As Integer
     Dim strFileName As String
+    Dim lstItem As ListViewItem
     Dim appliance As New Appliance
     ' One name per combo item, matched by position with dblDfltPower; item 0 is a prompt.
     Dim comboitems() As String = {"Select an Appliance", "Clothes Dryer", "Oscillating Fan", "Electric Oven", "Refrigerator", "Space Heater", "Flat Screen TV", "Laundry Washer", "Cloth Washer"}
@@ -349,6 +350,39 @@ Public Class CalvoLor_P5
         LoadFile()
     End Sub
 
+
+    'Writes every row of the list to the chosen file, one line a row, its columns separated by tabs
+    Private Sub SaveFile()
+        Try
+            If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+                strFileName = SaveFileDialog1.FileName
+                Dim sw As New IO.StreamWriter(strFileName)
+                For Each lstRow As ListViewItem In ListView1.Items
+                    sw.WriteLine(lstRow.Text & vbTab & lstRow.SubItems(1).Text & vbTab & lstRow.SubItems(2).Text & vbTab & lstRow.SubItems(3).Text & vbTab & lstRow.SubItems(4).Text)
+                Next
+                sw.Close()
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    'Replaces the list with the rows of a file that SaveFile wrote
+    Private Sub LoadFile()
+        Try
+            If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+                strFileName = OpenFileDialog1.FileName
+                ListView1.Items.Clear()
+                Dim sr As New IO.StreamReader(strFileName)
+                Do While sr.Peek() <> -1
+                    ListView1.Items.Add(New ListViewItem(sr.ReadLine.Split(vbTab)))
+                Loop
+                sr.Close()
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
 
     Private Sub ComboBoxItems()
         cmbAppliance.Items.AddRange(comboitems)
