@@ -5,13 +5,18 @@ Public Class CostTests
                      {form.txtDailyTotal.Text, form.txtMonthlyTotal.Text, form.txtYearlyTotal.Text})
     End Sub
 
+    ' Shows the form with the appliance chosen, 0.2 a kWh and 2 hours a day.
+    Private Shared Sub Choose(form As CalvoLor_P5, appliance As String)
+        form.Show()
+        form.cmbAppliance.SelectedItem = appliance
+        form.txtKiloCost.Text = "0.2"
+        form.txtNumHours.Text = "2"
+    End Sub
+
     <Fact>
     Sub ChoosingAnApplianceFillsItsKwHShowsTheWaterBoxForWashersOnlyAndShowsTotals()
         Using form As New CalvoLor_P5
-            form.Show()
-            form.cmbAppliance.SelectedItem = "Clothes Dryer"
-            form.txtKiloCost.Text = "0.2"
-            form.txtNumHours.Text = "2"
+            Choose(form, "Clothes Dryer")
 
             form.cmbAppliance.SelectedItem = "Electric Oven"
             Assert.Equal("4.2", form.txtApplCost.Text)
@@ -28,10 +33,7 @@ Public Class CostTests
     <Fact>
     Sub ChangingAnyInputBringsTheTotalsUpToDate()
         Using form As New CalvoLor_P5
-            form.Show()
-            form.cmbAppliance.SelectedItem = "Refrigerator"
-            form.txtKiloCost.Text = "0.2"
-            form.txtNumHours.Text = "2"
+            Choose(form, "Refrigerator")
             form.txtApplCost.Text = "1.2"
             AssertTotals(form, 1.2 * 2 * 0.2)
 
@@ -49,10 +51,7 @@ Public Class CostTests
     <Fact>
     Sub ANonNumericInputShowsItsErrorAndItsValueIsNotStored()
         Using form As New CalvoLor_P5
-            form.Show()
-            form.cmbAppliance.SelectedItem = "Laundry Washer"
-            form.txtKiloCost.Text = "0.2"
-            form.txtNumHours.Text = "2"
+            Choose(form, "Laundry Washer")
             Dim cases = {(form.txtKiloCost, form.ErrorKilo, "Cost Per KwH must be numeric!"),
                          (form.txtApplCost, form.ErrorAppliance, "Kilowatts per hour must be numeric!"),
                          (form.txtNumHours, form.ErrorNumHours, "Hours per day must be numeric!"),
@@ -76,10 +75,7 @@ Public Class CostTests
     <Fact>
     Sub HoursOutsideZeroToTwentyFourShowTheRangeErrorAndNoNewTotals()
         Using form As New CalvoLor_P5
-            form.Show()
-            form.cmbAppliance.SelectedItem = "Oscillating Fan"
-            form.txtKiloCost.Text = "0.2"
-            form.txtNumHours.Text = "2"
+            Choose(form, "Oscillating Fan")
 
             Assert.Equal({"Hours per day must be between 0 - 24!"}, Answer(Sub() form.txtNumHours.Text = "25"))
             Assert.Equal("Hours per day must be between 0 - 24!", form.ErrorNumHours.GetError(form.txtNumHours))
