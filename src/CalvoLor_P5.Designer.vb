@@ -191,7 +191,7 @@ Partial Class CalvoLor_P5
         'lblWaterCost
         '
         Me.lblWaterCost.AutoSize = True
-        Me.lblWaterCost.Location = New System.Drawing.Point(55, 47)
+        Me.lblWaterCost.Location = New System.Drawing.Point(55, 21)
         Me.lblWaterCost.Name = "lblWaterCost"
         Me.lblWaterCost.Size = New System.Drawing.Size(80, 13)
         Me.lblWaterCost.TabIndex = 3
@@ -200,7 +200,7 @@ Partial Class CalvoLor_P5
         'lblGallons
         '
         Me.lblGallons.AutoSize = True
-        Me.lblGallons.Location = New System.Drawing.Point(21, 21)
+        Me.lblGallons.Location = New System.Drawing.Point(21, 47)
         Me.lblGallons.Name = "lblGallons"
         Me.lblGallons.Size = New System.Drawing.Size(115, 13)
         Me.lblGallons.TabIndex = 2

@@ -26,6 +26,9 @@ Public Class CostTests
             form.cmbAppliance.SelectedItem = "Cloth Washer"
             Assert.Equal("5", form.txtApplCost.Text)
             Assert.True(form.grpWaterAppliance.Visible)
+            ' Each water box sits on the row of its own label.
+            Assert.InRange(form.lblGallons.Top - form.txtNumGallons.Top, 0, form.txtNumGallons.Height)
+            Assert.InRange(form.lblWaterCost.Top - form.txtWaterCost.Top, 0, form.txtWaterCost.Height)
             AssertTotals(form, 5.0 * 2 * 0.2)
         End Using
     End Sub
