@@ -415,18 +415,19 @@ Public Class CalvoLor_P5
             For Each file In sFiles
                 MsgBox(file)
                 sr = New IO.StreamReader(file)
-                Dim counter As Integer
-                counter = 0
-                ' Reads one line per combo item into the same index, starting at 0, so the file's
-                ' first line replaces the value for item 0. comboitems.Length must not exceed the
-                ' nine array entries. Each line is converted implicitly to Double. A non-numeric
-                ' line throws, the catch shows it, and values read before it stay. With several
-                ' files dropped, a later file overwrites an earlier one. New defaults only reach
-                ' txtApplCost on the next selection change.
-                For counter = 0 To comboitems.Length - 1
-                    dblDfltPower(counter) = sr.ReadLine
-                Next
-                sr.Close()
+                Using sr
+                    Dim counter As Integer
+                    counter = 0
+                    ' Reads one line per combo item into the same index, starting at 0, so the file's
+                    ' first line replaces the value for item 0. comboitems.Length must not exceed the
+                    ' nine array entries. Each line is converted implicitly to Double. A non-numeric
+                    ' line throws, the catch shows it, and values read before it stay. With several
+                    ' files dropped, a later file overwrites an earlier one. New defaults only reach
+                    ' txtApplCost on the next selection change.
+                    For counter = 0 To comboitems.Length - 1
+                        dblDfltPower(counter) = sr.ReadLine
+                    Next
+                End Using
 
             Next
         Catch ex As Exception
