@@ -32,7 +32,7 @@ Public Class CalvoLor_P5
 
 
             'Store selected item text into Appliance object
-            appliance.strSelection = cmbAppliance.Text.ToString
+            appliance.strSelection = cmbAppliance.Text
 
             'Select Case for specific Appliance selection in combobox
             Select Case appliance.strSelection
